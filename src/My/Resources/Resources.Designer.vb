@@ -198,7 +198,7 @@ Namespace My.Resources
         '''<summary>
         '''  Cerca una risorsa localizzata di tipo System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Lanmevia_Head() As System.Drawing.Bitmap
+        Friend ReadOnly Property Nora_Head() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Lanmevia Head", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
@@ -208,7 +208,7 @@ Namespace My.Resources
         '''<summary>
         '''  Cerca una risorsa localizzata di tipo System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Lanmevia_Head_Light() As System.Drawing.Bitmap
+        Friend ReadOnly Property Nora_Head_Light() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Lanmevia Head Light", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)

@@ -1,0 +1,109 @@
+''' <summary>
+''' The grid game: sixteen spots in four rows of four, numbered row by row from the top left.
+''' </summary>
+Public Class MinouGrid
+
+#Region "Member Data"
+
+    ''' <summary>
+    ''' Must match the sixteen spot buttons, numbered 0 to 15.
+    ''' </summary>
+    Const Buttons As Integer = 16
+    ''' <summary>
+    ''' The name in the found messages; ZiZiGrid sets its own.
+    ''' </summary>
+    Public catName As String = "Minou"
+    Public minou As Integer
+    Public guesses As Integer
+    Public minouHidden As Boolean
+    Public RNG As New Random
+
+#End Region
+
+#Region "Helper Methods"
+
+    Private Sub ResetGame()
+        guesses = 0
+        xMinouPictureBox.Visible = False
+        xGuessesLabel.Visible = False
+        minouHidden = True
+    End Sub
+
+    Private Function Distance(ByVal startAt As Integer) As Integer
+        ' One move goes up, down, left or right, so the distance is the row difference plus the
+        ' column difference. Example: spots 0 and 15 are 3 rows and 3 columns apart, so 6.
+        Return Math.Abs(startAt \ 4 - minou \ 4) + Math.Abs(startAt Mod 4 - minou Mod 4)
+    End Function
+
+    Private Sub ButtonReport(ByVal sender As Object, ByVal buttonNumber As Integer)
+        ' Once the cat is found, clicks are ignored until the game is reset.
+        If Not minouHidden Then Exit Sub
+
+        ' Otherwise, Minou is hidden
+        If minou = buttonNumber Then
+            ' The click that finds the cat counts as a guess too.
+            guesses += 1
+            ' The cat picture is placed over the clicked spot.
+            xMinouPictureBox.Location = sender.location
+            xMinouPictureBox.Visible = True
+            xGuessesLabel.Visible = True
+            ' More than 8 guesses asks the player to do better; 2 to 8 gets praise.
+            If guesses > 8 Then
+                xGuessesLabel.Text = "You found " & catName & " in " & guesses & " guesses.  Can you find her in less?"
+            ElseIf guesses > 1 Then
+                xGuessesLabel.Text = "You found " & catName & " in " & guesses & " guesses.  Well done!"
+            Else
+                xGuessesLabel.Text = "You found " & catName & " in 1 guess. Congratulations!"
+            End If
+            minouHidden = False
+        Else
+            ' A spot that already shows its distance is not counted again. The restart button
+            ' clears every text so this check works in a new round.
+            If sender.text = String.Empty Then
+                guesses += 1
+                sender.text = Distance(buttonNumber).ToString
+            End If  ' If no text yet written
+        End If  ' If Minou found
+    End Sub
+
+#End Region
+
+#Region "Button Click Procedures"
+
+    ''' <summary>
+    ''' Each spot button is named Button and its number, so one procedure serves them all.
+    ''' </summary>
+    Private Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        Button0.Click, Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, _
+        Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, _
+        Button12.Click, Button13.Click, Button14.Click, Button15.Click
+        ButtonReport(sender, CInt(sender.Name.Substring(6)))
+    End Sub
+
+#End Region
+
+#Region "Game Control Click Procedures"
+
+    Private Sub xStartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xStartButton.Click
+        ResetGame()
+
+        For spot As Integer = 0 To Buttons - 1
+            Controls("Button" & spot).Text = String.Empty
+        Next
+
+        ' The upper bound of Next is exclusive, so this picks 0 to 15.
+        minou = RNG.Next(0, Buttons)
+    End Sub
+
+    Private Sub Minou_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ResetGame()
+        minou = RNG.Next(0, Buttons)
+    End Sub
+
+    Private Sub xExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xExitButton.Click
+        Me.Close()
+    End Sub
+
+#End Region
+
+End Class
