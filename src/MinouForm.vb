@@ -12,31 +12,37 @@ Public Class MinouForm
         ' until it closes.
         Dim form As New MinouGrid
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub xWheelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xWheelButton.Click
         Dim form As New MinouWheel
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub xCycleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xCycleButton.Click
         Dim form As New MinouCycle
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub xBipartiteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xBipartiteButton.Click
         Dim form As New MinouBipartite
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub xBinaryTreeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xBinaryTreeButton.Click
         Dim form As New MinouBinaryTree
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub xHelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xHelpButton.Click
         Dim form As New MinouInstruction
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     ''' <summary>
@@ -46,15 +52,18 @@ Public Class MinouForm
     Private Sub MinouForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim form As New MinouInstruction
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub xHistoryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xHistoryButton.Click
         Dim form As New MinouHistory
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub xZiZiButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xZiZiButton.Click
         Dim form As New ZiZiGrid
         form.ShowDialog()
+        form.Dispose()
     End Sub
 End Class
